@@ -1,0 +1,64 @@
+Imports System.Windows.Forms
+Imports WindowsApplication15
+Imports Xunit
+
+' Drives Form1 as a user would: type into the boxes, click the tab's Calculate button, read the results.
+Public Class Form1Tests
+
+    Private Shared Function Box(form As Form1, name As String) As TextBox
+        Return CType(form.Controls.Find(name, True)(0), TextBox)
+    End Function
+
+    ' Shows the form on the tab at tabIndex, fills the given boxes and clicks the named button.
+    Private Shared Function Calculate(tabIndex As Integer, button As String, ParamArray inputs As String()) As Form1
+        Dim form As New Form1()
+        form.Show()
+        CType(form.Controls.Find("TabControl1", True)(0), TabControl).SelectedIndex = tabIndex
+        For i = 0 To inputs.Length - 1 Step 2
+            Box(form, inputs(i)).Text = inputs(i + 1)
+        Next
+        CType(form.Controls.Find(button, True)(0), Button).PerformClick()
+        Return form
+    End Function
+
+    Private Shared Sub AssertBoxes(form As Form1, ParamArray expected As String())
+        For i = 0 To expected.Length - 1 Step 2
+            Assert.Equal(expected(i + 1), Box(form, expected(i)).Text)
+        Next
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FormOpensWithTitleTabsAndIcon()
+        Using form As New Form1()
+            form.Show()
+            Assert.Equal("Crowd Funding Calculator", form.Text)
+            Assert.NotNull(form.Icon)
+            Dim tabs = CType(form.Controls.Find("TabControl1", True)(0), TabControl).TabPages
+            Assert.Equal({"Kickstarter", "IndieGoGo", "RocketHub"}, tabs.Cast(Of TabPage)().Select(Function(t) t.Text))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KickstarterCalculatesFeesAndMoneyReceived()
+        AssertBoxes(Calculate(0, "Button1", "TextBox1", "1000", "TextBox2", "100"),
+                    "TextBox3", "50", "TextBox4", "30", "TextBox5", "30", "TextBox6", "890")
+    End Sub
+
+    <Fact>
+    Public Sub IndieGoGoCalculatesFullAndPartialFunding()
+        AssertBoxes(Calculate(1, "Button2", "TextBox7", "1000"),
+                    "TextBox8", "40", "TextBox9", "90", "TextBox10", "30", "TextBox11", "930", "TextBox12", "880")
+    End Sub
+
+    <Fact>
+    Public Sub RocketHubCalculatesFullAndPartialFunding()
+        AssertBoxes(Calculate(2, "Button3", "TextBox13", "1000"),
+                    "TextBox14", "40", "TextBox15", "80", "TextBox16", "40", "TextBox17", "920", "TextBox18", "880")
+    End Sub
+
+    <Fact>
+    Public Sub BlankAmountThrowsInvalidCast()
+        Assert.Throws(Of InvalidCastException)(Sub() Calculate(0, "Button1", "TextBox2", "100"))
+    End Sub
+End Class
