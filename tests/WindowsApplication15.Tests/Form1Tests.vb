@@ -5,25 +5,25 @@ Imports Xunit
 ' Drives Form1 as a user would: type into the boxes, click the tab's Calculate button, read the results.
 Public Class Form1Tests
 
-    Private Shared Function Box(form As Form1, name As String) As TextBox
-        Return CType(form.Controls.Find(name, True)(0), TextBox)
+    Private Shared Function Find(Of T As Control)(form As Form1, name As String) As T
+        Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
     ' Shows the form on the tab at tabIndex, fills the given boxes and clicks the named button.
     Private Shared Function Calculate(tabIndex As Integer, button As String, ParamArray inputs As String()) As Form1
         Dim form As New Form1()
         form.Show()
-        CType(form.Controls.Find("TabControl1", True)(0), TabControl).SelectedIndex = tabIndex
+        Find(Of TabControl)(form, "TabControl1").SelectedIndex = tabIndex
         For i = 0 To inputs.Length - 1 Step 2
-            Box(form, inputs(i)).Text = inputs(i + 1)
+            Find(Of TextBox)(form, inputs(i)).Text = inputs(i + 1)
         Next
-        CType(form.Controls.Find(button, True)(0), Button).PerformClick()
+        Find(Of Button)(form, button).PerformClick()
         Return form
     End Function
 
     Private Shared Sub AssertBoxes(form As Form1, ParamArray expected As String())
         For i = 0 To expected.Length - 1 Step 2
-            Assert.Equal(expected(i + 1), Box(form, expected(i)).Text)
+            Assert.Equal(expected(i + 1), Find(Of TextBox)(form, expected(i)).Text)
         Next
         form.Close()
     End Sub
@@ -34,7 +34,7 @@ Public Class Form1Tests
             form.Show()
             Assert.Equal("Crowd Funding Calculator", form.Text)
             Assert.NotNull(form.Icon)
-            Dim tabs = CType(form.Controls.Find("TabControl1", True)(0), TabControl).TabPages
+            Dim tabs = Find(Of TabControl)(form, "TabControl1").TabPages
             Assert.Equal({"Kickstarter", "IndieGoGo", "RocketHub"}, tabs.Cast(Of TabPage)().Select(Function(t) t.Text))
         End Using
     End Sub
