@@ -57,8 +57,22 @@ Public Class Form1Tests
                     "TextBox14", "40", "TextBox15", "80", "TextBox16", "40", "TextBox17", "920", "TextBox18", "880")
     End Sub
 
-    <Fact>
-    Public Sub BlankAmountThrowsInvalidCast()
-        Assert.Throws(Of InvalidCastException)(Sub() Calculate(0, "Button1", "TextBox2", "100"))
+    <Theory>
+    <InlineData(0, "Button1", "TextBox1", "", "TextBox6")>
+    <InlineData(1, "Button2", "TextBox7", "abc", "TextBox11")>
+    <InlineData(2, "Button3", "TextBox13", "", "TextBox17")>
+    Public Sub NonNumericAmountShowsMessageAndLeavesResultsEmpty(tabIndex As Integer, button As String, box As String, text As String, result As String)
+        ' The click's message box is modal: a timer notes it and closes it.
+        Dim shown = False
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If TypeOf open IsNot Form1 Then shown = True : timer.Stop() : open.Close() : Exit For
+                                   Next
+                               End Sub
+        timer.Start()
+        AssertBoxes(Calculate(tabIndex, button, box, text), result, "")
+        timer.Dispose()
+        Assert.True(shown)
     End Sub
 End Class
